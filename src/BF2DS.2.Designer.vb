@@ -8,7 +8,7 @@ Partial Public Class BF2DS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Public Function AddPlayerInfoRow( _
+        Public Overloads Function AddPlayerInfoRow( _
                     ByVal pid As String,  _
                     ByVal nick As String,  _
                     ByVal Global_score As Long,  _

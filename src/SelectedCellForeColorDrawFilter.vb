@@ -42,7 +42,7 @@ Public Class SelectedCellForeColorDrawFilter
                     ' Fills a fixed 200x50 area with the cell's back brush before the badge is
                     ' drawn at 0,0.
                     drawParams.Graphics.FillRectangle(drawParams.BackBrush, New RectangleF(0, 0, 200, 50))
-                    drawParams.Graphics.DrawImage(System.Drawing.Image.FromFile(System.Windows.Forms.Application.StartupPath & "\" & cell.Value & "x.png"), 0, 0)
+                    drawParams.Graphics.DrawImage(System.Drawing.Image.FromFile(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, cell.Value & "x.png")), 0, 0)
                     Return True
                 End If
                 ' Other columns keep the grid's default back color drawing.
