@@ -17,4 +17,9 @@ fi
 trap 'kill $server ${xvfb:-} 2> /dev/null || true' EXIT
 for i in $(seq 50); do grep -q listening /tmp/dorlaren-stats-test.log && break; sleep 0.2; done
 export MONO_IOMAP=all http_proxy=http://127.0.0.1:$port
-mono "$out/nunit3-console.exe" "$out/DorlaRen.Tests.dll" --inprocess --noresult
+log=$(mktemp)
+mono "$out/nunit3-console.exe" "$out/DorlaRen.Tests.dll" --inprocess --noresult | tee "$log"
+status=${PIPESTATUS[0]}
+sed -n 's/.*Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\).*/tests: \1 passed, \2 failed/p' "$log"
+rm -f "$log"
+exit $status

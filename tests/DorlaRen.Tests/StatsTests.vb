@@ -8,7 +8,7 @@ Public Class StatsTests
 
     <OneTimeSetUp()> _
     Public Sub Open()
-        mForm = OpenForm("Alpha:True" & vbCrLf & "Charlie:False" & vbCrLf)
+        mForm = OpenForm("Alpha:True" & vbCrLf)
     End Sub
 
     <OneTimeTearDown()> _
@@ -24,10 +24,21 @@ Public Class StatsTests
         Return mForm.BF2DS1.Awards.Select("Player = '" & aNick & "'")
     End Function
 
+    ' What follows the Add dialog: the name is listed checked, which loads him.
+    Private Sub AddCharlie()
+        mForm.CheckedListBox1.Items.Add("Charlie", True)
+    End Sub
+
+    Private Sub RemoveCharlie()
+        mForm.CheckedListBox1.SetItemChecked(ItemIndex(mForm, "Charlie"), False)
+        mForm.CheckedListBox1.Items.Remove("Charlie")
+    End Sub
+
     <Test()> _
     Public Sub EnablingAPlayerLoadsHisRowAwardsAndTab()
-        mForm.CheckedListBox1.SetItemChecked(ItemIndex(mForm, "Charlie"), True)
+        AddCharlie()
         Try
+            Assert.IsTrue(mForm.CheckedListBox1.GetItemChecked(ItemIndex(mForm, "Charlie")))
             Assert.AreEqual(1, PlayerRows("Charlie").Length)
             Assert.AreEqual("7", PlayerRows("Charlie")(0)("Rank"))
             Assert.AreEqual("43001103", FindTab(mForm, "Charlie").Tag)
@@ -36,15 +47,15 @@ Public Class StatsTests
             Assert.AreEqual(MedalsIndex._2020913, CType(lMedal("ImageIndex"), MedalsIndex))
             Assert.AreEqual(7, AwardRows("Charlie").Length)
         Finally
-            mForm.CheckedListBox1.SetItemChecked(ItemIndex(mForm, "Charlie"), False)
+            RemoveCharlie()
         End Try
     End Sub
 
     <Test()> _
     Public Sub DisablingAPlayerRemovesHisTabRowAndAwards()
-        mForm.CheckedListBox1.SetItemChecked(ItemIndex(mForm, "Charlie"), True)
+        AddCharlie()
         Assert.IsNotNull(FindTab(mForm, "Charlie"))
-        mForm.CheckedListBox1.SetItemChecked(ItemIndex(mForm, "Charlie"), False)
+        RemoveCharlie()
         Assert.IsNull(FindTab(mForm, "Charlie"))
         Assert.AreEqual(0, PlayerRows("Charlie").Length)
         Assert.AreEqual(0, AwardRows("Charlie").Length)
@@ -56,7 +67,7 @@ Public Class StatsTests
         Dim lAwards As AwardsControl = mForm.AwardsControl1
         ' At start the first player's awards show.
         Assert.AreEqual(New Integer() {10, 8, 8}, New Integer() {lAwards.Badges.Items.Count, lAwards.Medals.Items.Count, lAwards.Ribbons.Items.Count})
-        mForm.CheckedListBox1.SetItemChecked(ItemIndex(mForm, "Charlie"), True)
+        AddCharlie()
         Try
             mForm.PlayerListTabs.SelectedTab = FindTab(mForm, "Charlie")
             Assert.AreEqual(New Integer() {3, 2, 2}, New Integer() {lAwards.Badges.Items.Count, lAwards.Medals.Items.Count, lAwards.Ribbons.Items.Count})
@@ -69,7 +80,7 @@ Public Class StatsTests
             lAwards.Badges.Items(0).Selected = True
             StringAssert.StartsWith("Badge with id 1031105 at level 3", lAwards.ToolTip1.GetToolTip(lAwards.Badges))
         Finally
-            mForm.CheckedListBox1.SetItemChecked(ItemIndex(mForm, "Charlie"), False)
+            RemoveCharlie()
         End Try
     End Sub
 
