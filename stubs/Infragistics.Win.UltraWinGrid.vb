@@ -104,11 +104,6 @@ Namespace Global.Infragistics.Win.UltraWinGrid
                 Select Case lCell.Column.CellAppearance.ImageBackgroundStyle
                     Case ImageBackgroundStyle.Stretched
                         e.Graphics.DrawImage(lImage, lArea)
-                    Case ImageBackgroundStyle.Tiled
-                        Using lBrush As New TextureBrush(lImage, WrapMode.Tile)
-                            lBrush.TranslateTransform(lArea.X, lArea.Y)
-                            e.Graphics.FillRectangle(lBrush, lArea)
-                        End Using
                     Case Else
                         e.Graphics.DrawImage(lImage, lArea.X + (lArea.Width - lImage.Width) \ 2, _
                             lArea.Y + (lArea.Height - lImage.Height) \ 2, lImage.Width, lImage.Height)

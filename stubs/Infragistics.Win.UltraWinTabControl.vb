@@ -243,31 +243,15 @@ Namespace Global.Infragistics.Win.UltraWinTabControl
         End Sub
     End Class
 
-    ' Tabs that each show their own TabPage; the controls of SharedControlsPage move onto the selected page.
+    ' Tabs that each show their own TabPage.
     Public Class UltraTabControl
         Inherits UltraTabControlBase
-
-        Private mShared As New System.Collections.Generic.List(Of Control)
 
         Friend Overrides Sub ShowPages()
             Dim lPage As UltraTabPageControl = Nothing
             If SelectedTab IsNot Nothing Then lPage = SelectedTab.TabPage
-            If SharedControlsPage IsNot Nothing Then
-                SharedControlsPage.Visible = False
-                For Each c As Control In SharedControlsPage.Controls
-                    If Not mShared.Contains(c) Then mShared.Add(c)
-                Next
-                If lPage IsNot Nothing Then
-                    For Each c As Control In mShared
-                        If Not c.IsDisposed AndAlso c.Parent IsNot lPage Then
-                            lPage.Controls.Add(c)
-                            c.BringToFront()
-                        End If
-                    Next
-                End If
-            End If
             For Each c As Control In Me.Controls
-                If TypeOf c Is UltraTabPageControl Then c.Visible = (c Is lPage)
+                c.Visible = (c Is lPage)
             Next
         End Sub
 

@@ -18,7 +18,6 @@ Namespace Global.Infragistics.Win
     Public Enum ImageBackgroundStyle
         Centered
         Stretched
-        Tiled
     End Enum
 
     Public Interface IUIElementDrawFilter

@@ -5,7 +5,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Implements IDisposable
 
-        Private mMissingSchemaAction As MissingSchemaAction = MissingSchemaAction.Add
+        Private mMissingSchemaAction As MissingSchemaAction
 
         Public Property MissingSchemaAction() As MissingSchemaAction
             Get
@@ -17,39 +17,21 @@ Namespace Global.System.Data.OleDb
         End Property
 
         ''' <summary>
-        ''' Adds the recordset's rows to the table srcTable of dataSet, creating the table and any
-        ''' missing columns (as String) unless MissingSchemaAction says otherwise. Returns the number of rows added.
+        ''' Adds a table srcTable to dataSet with the recordset's columns (as String) and rows.
+        ''' Returns the number of rows added.
         ''' </summary>
         Public Function Fill(ByVal dataSet As DataSet, ByVal ADODBRecordSet As Object, ByVal srcTable As String) As Integer
             Dim oRs As ADODB.Recordset = CType(ADODBRecordSet, ADODB.Recordset)
-            Dim oTable As DataTable
+            Dim oTable As DataTable = dataSet.Tables.Add(srcTable)
             Dim oRow As DataRow
 
-            If dataSet.Tables.Contains(srcTable) Then
-                oTable = dataSet.Tables(srcTable)
-            Else
-                oTable = New DataTable(srcTable)
-            End If
             For Each szName As String In oRs.ColumnNames
-                If Not oTable.Columns.Contains(szName) Then
-                    Select Case mMissingSchemaAction
-                        Case MissingSchemaAction.Add, MissingSchemaAction.AddWithKey
-                            oTable.Columns.Add(szName, GetType(String))
-                        Case MissingSchemaAction.Error
-                            Throw New InvalidOperationException("Missing the column '" & szName & "' in the table '" & srcTable & "'.")
-                    End Select
-                End If
+                oTable.Columns.Add(szName, GetType(String))
             Next
-            If Not dataSet.Tables.Contains(srcTable) Then
-                dataSet.Tables.Add(oTable)
-            End If
-
             For Each aValues As String() In oRs.Rows
                 oRow = oTable.NewRow()
-                For i As Integer = 0 To oRs.ColumnNames.Length - 1
-                    If oTable.Columns.Contains(oRs.ColumnNames(i)) AndAlso aValues(i) IsNot Nothing Then
-                        oRow(oRs.ColumnNames(i)) = aValues(i)
-                    End If
+                For i As Integer = 0 To aValues.Length - 1
+                    If aValues(i) IsNot Nothing Then oRow(i) = aValues(i)
                 Next
                 oTable.Rows.Add(oRow)
             Next

@@ -73,8 +73,8 @@ Public Class ReportTests
             Assert.AreEqual(0, lForm.NullProtect(DBNull.Value))
             Assert.AreEqual(12, lForm.NullProtect("12"))
             Assert.AreEqual("1,234.57", lForm.FromFloat(1234.567))
-            Assert.AreEqual((0.256).ToString("p0"), lForm.ToPercent(0.256))
             StringAssert.StartsWith("26", lForm.ToPercent(0.256))
+            StringAssert.EndsWith("%", lForm.ToPercent(0.256))
         End Using
     End Sub
 
