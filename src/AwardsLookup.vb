@@ -35,6 +35,8 @@ Public Class AwardsLookup
 
         Catch ex As Exception
             MsgBox("Error reading the award description file:" & vbCrLf & ex.Message)
+            ' An empty lookup table keeps the view below working; every lookup then finds nothing.
+            DsImport1.Tables.Add().Columns.Add("ID")
         End Try
         ' Sorting on "ID" is what lets GetAwardInfo call Find by award ID.
         aDataview = New DataView(DsImport1.Tables(0), "", "ID", DataViewRowState.CurrentRows)

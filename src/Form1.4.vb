@@ -76,7 +76,7 @@ Partial Public Class Form1
             value_2 = CStr(NullProtect(myPlayer.Item("Teamwork_score_")))
             myReportg.TheData.AddTheDataRow("Player Profile", "Teamwork Score", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
             ' Kills and Deaths are counts read through NullProtect. KDR, in the next block, is
-            ' read with CDbl directly.
+            ' a ratio formatted with FromFloat.
             myPlayer = BF2DS1.PlayerInfo.Select("", "kills DESC", DataViewRowState.CurrentRows)(0)
             name_1 = CStr(myPlayer.Item("nick"))
             value_1 = CStr(NullProtect(myPlayer.Item("kills")))
@@ -93,23 +93,21 @@ Partial Public Class Form1
             myReportg.TheData.AddTheDataRow("Player Profile", "Deaths", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
             myPlayer = BF2DS1.PlayerInfo.Select("", "KDR DESC", DataViewRowState.CurrentRows)(0)
             name_1 = CStr(myPlayer.Item("nick"))
-            ' KDR goes straight into CDbl with no NullProtect. CDbl throws InvalidCastException on
-            ' DBNull.Value, so the rows picked by the DESC and ASC sorts must hold a number here.
-            ' The same holds for every column below that is read with CDbl, handed to FromFloat or
-            ' ToPercent.
-            value_1 = FromFloat(CDbl(myPlayer.Item("KDR")))
+            ' FromFloat and ToPercent show DBNull.Value as 0, as NullProtect does, so a row without
+            ' the value, which the ASC sort picks first, does not stop the report.
+            value_1 = FromFloat(myPlayer.Item("KDR"))
             myPlayer = BF2DS1.PlayerInfo.Select("", "KDR ASC", DataViewRowState.CurrentRows)(0)
             name_2 = CStr(myPlayer.Item("nick"))
-            value_2 = FromFloat(CDbl(myPlayer.Item("KDR")))
+            value_2 = FromFloat(myPlayer.Item("KDR"))
             myReportg.TheData.AddTheDataRow("Player Profile", "Kills/Deaths Ratio", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
             myPlayer = BF2DS1.PlayerInfo.Select("", "suicides DESC", DataViewRowState.CurrentRows)(0)
             name_1 = CStr(myPlayer.Item("nick"))
-            ' Suicides are read with CDbl and formatted with FromFloat, like the ratio columns,
+            ' Suicides are formatted with FromFloat, like the ratio columns,
             ' rather than with NullProtect and CStr like the other counts.
-            value_1 = FromFloat(CDbl(myPlayer.Item("suicides")))
+            value_1 = FromFloat(myPlayer.Item("suicides"))
             myPlayer = BF2DS1.PlayerInfo.Select("", "suicides ASC", DataViewRowState.CurrentRows)(0)
             name_2 = CStr(myPlayer.Item("nick"))
-            value_2 = FromFloat(CDbl(myPlayer.Item("suicides")))
+            value_2 = FromFloat(myPlayer.Item("suicides"))
             ' This is the only row whose best-player text has extra words between the nick and the
             ' bracketed value.
             myReportg.TheData.AddTheDataRow("Player Profile", "Suicidal tendencies", name_1 & " needs Lithium (" & value_1 & ")", name_2 & " (" & value_2 & ")")
@@ -185,32 +183,30 @@ Partial Public Class Form1
             name_2 = CStr(myPlayer.Item("nick"))
             value_2 = CStr(NullProtect(myPlayer.Item("kill_assists_as_passenger")))
             myReportg.TheData.AddTheDataRow("Teamwork", "Kill assists (passenger)", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
-            ' Accuracy is formatted with ToPercent instead of NullProtect, so the rows picked by
-            ' both sorts must hold a value CDbl can convert. The column name contains a hyphen and
-            ' is used unchanged in the sort strings and in Item.
+            ' Accuracy is a percentage formatted with ToPercent instead of NullProtect. The column
+            ' name contains a hyphen and is used unchanged in the sort strings and in Item.
             myPlayer = BF2DS1.PlayerInfo.Select("", "Overall_small-arms_accuracy DESC", DataViewRowState.CurrentRows)(0)
             name_1 = CStr(myPlayer.Item("nick"))
-            value_1 = ToPercent(CDbl(myPlayer.Item("Overall_small-arms_accuracy")))
+            value_1 = ToPercent(myPlayer.Item("Overall_small-arms_accuracy"))
             myPlayer = BF2DS1.PlayerInfo.Select("", "Overall_small-arms_accuracy ASC", DataViewRowState.CurrentRows)(0)
             name_2 = CStr(myPlayer.Item("nick"))
-            value_2 = ToPercent(CDbl(myPlayer.Item("Overall_small-arms_accuracy")))
+            value_2 = ToPercent(myPlayer.Item("Overall_small-arms_accuracy"))
             myReportg.TheData.AddTheDataRow("Combat", "Accuracy", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
-            ' The per-minute and per-round columns in this group are read with CDbl and FromFloat,
-            ' so DBNull on a selected row throws here. Best_kill_streak and Worst_death_streak_ go
-            ' through NullProtect instead.
+            ' The per-minute and per-round columns in this group are formatted with FromFloat.
+            ' Best_kill_streak and Worst_death_streak_ go through NullProtect instead.
             myPlayer = BF2DS1.PlayerInfo.Select("", "kills_per_minute DESC", DataViewRowState.CurrentRows)(0)
             name_1 = CStr(myPlayer.Item("nick"))
-            value_1 = FromFloat(CDbl(myPlayer.Item("kills_per_minute")))
+            value_1 = FromFloat(myPlayer.Item("kills_per_minute"))
             myPlayer = BF2DS1.PlayerInfo.Select("", "kills_per_minute ASC", DataViewRowState.CurrentRows)(0)
             name_2 = CStr(myPlayer.Item("nick"))
-            value_2 = FromFloat(CDbl(myPlayer.Item("kills_per_minute")))
+            value_2 = FromFloat(myPlayer.Item("kills_per_minute"))
             myReportg.TheData.AddTheDataRow("Combat", "Kills/Minute", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
             myPlayer = BF2DS1.PlayerInfo.Select("", "kills_per_round_played DESC", DataViewRowState.CurrentRows)(0)
             name_1 = CStr(myPlayer.Item("nick"))
-            value_1 = FromFloat(CDbl(myPlayer.Item("kills_per_round_played")))
+            value_1 = FromFloat(myPlayer.Item("kills_per_round_played"))
             myPlayer = BF2DS1.PlayerInfo.Select("", "kills_per_round_played ASC", DataViewRowState.CurrentRows)(0)
             name_2 = CStr(myPlayer.Item("nick"))
-            value_2 = FromFloat(CDbl(myPlayer.Item("kills_per_round_played")))
+            value_2 = FromFloat(myPlayer.Item("kills_per_round_played"))
             myReportg.TheData.AddTheDataRow("Combat", "Kills/Round", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
             ' The highest streak is shown first and the lowest second, as in every other block. No
             ' block reverses the DESC and ASC order.
@@ -223,17 +219,17 @@ Partial Public Class Form1
             myReportg.TheData.AddTheDataRow("Combat", "Best kill streak", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
             myPlayer = BF2DS1.PlayerInfo.Select("", "Deaths_per_minute DESC", DataViewRowState.CurrentRows)(0)
             name_1 = CStr(myPlayer.Item("nick"))
-            value_1 = FromFloat(CDbl(myPlayer.Item("Deaths_per_minute")))
+            value_1 = FromFloat(myPlayer.Item("Deaths_per_minute"))
             myPlayer = BF2DS1.PlayerInfo.Select("", "Deaths_per_minute ASC", DataViewRowState.CurrentRows)(0)
             name_2 = CStr(myPlayer.Item("nick"))
-            value_2 = FromFloat(CDbl(myPlayer.Item("Deaths_per_minute")))
+            value_2 = FromFloat(myPlayer.Item("Deaths_per_minute"))
             myReportg.TheData.AddTheDataRow("Combat", "Deaths/Minute", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
             myPlayer = BF2DS1.PlayerInfo.Select("", "Deaths_per_round_played DESC", DataViewRowState.CurrentRows)(0)
             name_1 = CStr(myPlayer.Item("nick"))
-            value_1 = FromFloat(CDbl(myPlayer.Item("Deaths_per_round_played")))
+            value_1 = FromFloat(myPlayer.Item("Deaths_per_round_played"))
             myPlayer = BF2DS1.PlayerInfo.Select("", "Deaths_per_round_played ASC", DataViewRowState.CurrentRows)(0)
             name_2 = CStr(myPlayer.Item("nick"))
-            value_2 = FromFloat(CDbl(myPlayer.Item("Deaths_per_round_played")))
+            value_2 = FromFloat(myPlayer.Item("Deaths_per_round_played"))
             myReportg.TheData.AddTheDataRow("Combat", "Deaths/Round", name_1 & " (" & value_1 & ")", name_2 & " (" & value_2 & ")")
             ' Here the DESC row, the player with the longest death streak, still goes in the first
             ' player column, the same column that holds the best value for every other statistic.

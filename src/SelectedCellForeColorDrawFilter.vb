@@ -38,11 +38,12 @@ Public Class SelectedCellForeColorDrawFilter
                 '--get the cell
                 Dim cell As UltraGridCell = CType(drawParams.Element.SelectableItem, UltraGridCell)
                 ' The image is StartupPath\<cell value>x.png, so a value of 5 loads "5x.png".
-                If cell.Column.Key = "Rank" Then
-                    ' Fills a fixed 200x50 area with the cell's back brush before the badge is
-                    ' drawn at 0,0.
-                    drawParams.Graphics.FillRectangle(drawParams.BackBrush, New RectangleF(0, 0, 200, 50))
-                    drawParams.Graphics.DrawImage(System.Drawing.Image.FromFile(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, cell.Value & "x.png")), 0, 0)
+                ' A rank that is empty or "No Rank Found" has no image and is drawn as other cells.
+                If cell.Column.Key = "Rank" AndAlso IsNumeric(cell.Value) Then
+                    ' Fills the cell's area with its back brush before the badge is drawn at the
+                    ' cell's top left corner.
+                    drawParams.Graphics.FillRectangle(drawParams.BackBrush, drawParams.Element.Rect)
+                    drawParams.Graphics.DrawImage(System.Drawing.Image.FromFile(System.IO.Path.Combine(System.Windows.Forms.Application.StartupPath, cell.Value & "x.png")), drawParams.Element.Rect.X, drawParams.Element.Rect.Y)
                     Return True
                 End If
                 ' Other columns keep the grid's default back color drawing.

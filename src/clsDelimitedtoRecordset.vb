@@ -66,7 +66,7 @@ Public Class clsDelimitedtoRecordset
 
     ''' <summary>
     ''' OpenMode.Output replaces any schema.ini already in the folder. szFileFolder must end in a
-    ''' backslash, which BreakUpFilename guarantees.
+    ''' backslash, or be empty for the current folder, as BreakUpFilename leaves it.
     ''' </summary>
     Private Sub CreateSchemaFile(ByRef szFileFolder As String, ByRef szFileTitle As String)
         Dim intFile As Short
@@ -165,7 +165,7 @@ Public Class clsDelimitedtoRecordset
 
     ''' <summary>
     ''' Splits at the last backslash, so "C:\data\a.txt" gives "C:\data\" and "a.txt". Without a
-    ''' backslash, File is the whole name.
+    ''' backslash, File is the whole name and CurPath is left empty: the current folder.
     ''' </summary>
     Private Sub BreakUpFilename(ByRef fullfile As String, ByRef CurPath As String, ByRef File As String)
         Dim s As Short
@@ -183,8 +183,9 @@ Public Class clsDelimitedtoRecordset
         Loop Until foundslash Or s < 1
         If Not foundslash Then
             File = fullfile
+        Else
+            CurPath = CurPath & "\"
         End If
-        CurPath = CurPath & "\"
     End Sub
 
     ''' <summary>

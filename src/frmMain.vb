@@ -14,21 +14,22 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Format p0 multiplies by 100 and rounds to a whole number, so 0.256 shows as 26 with the
-    ''' current culture's percent sign.
+    ''' aValue is a percentage, as the accuracy columns hold it. Format p0 multiplies by 100 and
+    ''' rounds to a whole number, so 25.6 shows as 26 with the current culture's percent sign.
+    ''' Nothing and DBNull give "0".
     ''' </summary>
-    Public Function ToPercent(ByVal aValue As Double) As String
-        If IsNothing(aValue) Then Return "0"
-        Return String.Format("{0,0:p0}", aValue)
+    Public Function ToPercent(ByVal aValue As Object) As String
+        If IsNothing(aValue) OrElse IsDBNull(aValue) Then Return "0"
+        Return String.Format("{0,0:p0}", CDbl(aValue) / 100)
     End Function
 
     ''' <summary>
     ''' Format n2 adds group separators and two decimals, so 1234.567 shows as 1,234.57 under a US
-    ''' culture.
+    ''' culture. Nothing and DBNull give "0".
     ''' </summary>
-    Public Function FromFloat(ByVal aValue As Double) As String
-        If IsNothing(aValue) Then Return "0"
-        Return String.Format("{0,0:n2}", aValue)
+    Public Function FromFloat(ByVal aValue As Object) As String
+        If IsNothing(aValue) OrElse IsDBNull(aValue) Then Return "0"
+        Return String.Format("{0,0:n2}", CDbl(aValue))
     End Function
 
     ''' <summary>

@@ -83,11 +83,10 @@ Namespace Global.Infragistics.Win.UltraWinGrid
                 Dim lBackColor As Color = e.CellStyle.BackColor
                 If (e.State And DataGridViewElementStates.Selected) <> 0 Then lBackColor = e.CellStyle.SelectionBackColor
                 Using lBrush As New SolidBrush(lBackColor)
-                    Dim lParams As New UIElementDrawParams(New TextUIElementBase(lCell), e.Graphics, lBrush)
+                    Dim lParams As New UIElementDrawParams(New TextUIElementBase(lCell, lBounds), e.Graphics, lBrush)
                     If (mDrawFilter.GetPhasesToFilter(lParams) And DrawPhase.BeforeDrawBackColor) <> 0 Then
                         Dim lState As GraphicsState = e.Graphics.Save()
                         e.Graphics.SetClip(lBounds, CombineMode.Intersect)
-                        e.Graphics.TranslateTransform(lBounds.X, lBounds.Y)
                         lBackDone = mDrawFilter.DrawElement(DrawPhase.BeforeDrawBackColor, lParams)
                         e.Graphics.Restore(lState)
                     End If

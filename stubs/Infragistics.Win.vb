@@ -25,12 +25,15 @@ Namespace Global.Infragistics.Win
         Function DrawElement(ByVal drawPhase As DrawPhase, ByRef drawParams As UIElementDrawParams) As Boolean
     End Interface
 
-    ''' <summary>A painted part of a control; its context is the object it shows (a grid cell).</summary>
+    ''' <summary>A painted part of a control; its context is the object it shows (a grid cell), and
+    ''' Rect is where it lies on the control.</summary>
     Public Class UIElement
         Private mContext As Object
+        Private mRect As Rectangle
 
-        Friend Sub New(ByVal context As Object)
+        Friend Sub New(ByVal context As Object, ByVal rect As Rectangle)
             mContext = context
+            mRect = rect
         End Sub
 
         Public Function GetContext(ByVal type As Type) As Object
@@ -43,13 +46,19 @@ Namespace Global.Infragistics.Win
                 Return mContext
             End Get
         End Property
+
+        Public ReadOnly Property Rect() As Rectangle
+            Get
+                Return mRect
+            End Get
+        End Property
     End Class
 
     Public Class TextUIElementBase
         Inherits UIElement
 
-        Friend Sub New(ByVal context As Object)
-            MyBase.New(context)
+        Friend Sub New(ByVal context As Object, ByVal rect As Rectangle)
+            MyBase.New(context, rect)
         End Sub
     End Class
 

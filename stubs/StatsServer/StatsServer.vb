@@ -64,10 +64,7 @@ Module Program
                 lBody = "E" & vbTab & "unknown page" & vbLf
         End Select
 
-        ' The body ends where the connection closes, with no Content-Length: Mono's HttpWebRequest
-        ' then frees the connection when the body is read to its end. With a Content-Length it keeps
-        ' the connection until the response is closed, which the program never does, so its third
-        ' request would wait for a free connection until it timed out.
+        ' The body ends where the connection closes, with no Content-Length.
         Dim lBytes() As Byte = Encoding.UTF8.GetBytes("HTTP/1.1 200 OK" & vbCrLf & _
             "Content-Type: text/plain" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & lBody)
         aStream.Write(lBytes, 0, lBytes.Length)

@@ -49,6 +49,32 @@ Public Class LookupTests
     End Sub
 
     <Test()> _
+    Public Sub WithoutTheLookupFileLookupsFindNothing()
+        Dim lFile As String = Path.Combine(Application.StartupPath, "Lookup.csv")
+        ' The error box that the lookup shows is closed as soon as it opens.
+        Dim lTimer As New Timer
+        lTimer.Interval = 100
+        AddHandler lTimer.Tick, Sub()
+                                    For Each lBox As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                        If lBox.Modal Then lBox.Close()
+                                    Next
+                                End Sub
+        File.Move(lFile, lFile & ".away")
+        lTimer.Start()
+        Try
+            Dim lLookup As AwardsLookup = CType(Activator.CreateInstance(GetType(AwardsLookup), True), AwardsLookup)
+            Dim lName As String = "name"
+            Dim lDesc As String = "desc"
+            lLookup.GetAwardInfo("2020419", lName, lDesc)
+            Assert.AreEqual("name", lName)
+            Assert.AreEqual("desc", lDesc)
+        Finally
+            lTimer.Dispose()
+            File.Move(lFile & ".away", lFile)
+        End Try
+    End Sub
+
+    <Test()> _
     Public Sub SchemaFollowsDelimiterHeaderAndCharacterSet()
         Reader("a,b" & vbCrLf, ",", True, clsFPTypes.CharacterSets.txtANSI).Execute()
         StringAssert.Contains("[data.txt]", Schema())

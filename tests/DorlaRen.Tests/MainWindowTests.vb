@@ -76,18 +76,22 @@ Public Class MainWindowTests
     Public Sub DrawFilterDrawsTheRankImageOnlyInTheRankCell()
         Assert.IsNotNull(mRow, "UGPlayerInfo initialized no row for Alpha")
         Dim lFilter As IUIElementDrawFilter = mForm.UGPlayerInfo.DrawFilter
+        ' The cell lies away from the top left corner of what is drawn on.
+        Dim lRect As New Rectangle(60, 10, 120, 35)
         Using lBitmap As New Bitmap(200, 50), lGraphics As Graphics = Graphics.FromImage(lBitmap), lBrush As New SolidBrush(Color.Blue)
             lGraphics.Clear(Color.Red)
-            Dim lParams As New UIElementDrawParams(New TextUIElementBase(mRow.Cells("nick")), lGraphics, lBrush)
+            Dim lParams As New UIElementDrawParams(New TextUIElementBase(mRow.Cells("nick"), lRect), lGraphics, lBrush)
             Assert.AreEqual(DrawPhase.BeforeDrawBackColor, lFilter.GetPhasesToFilter(lParams))
             Assert.IsFalse(lFilter.DrawElement(DrawPhase.BeforeDrawBackColor, lParams))
-            Assert.AreEqual(Color.Red.ToArgb, lBitmap.GetPixel(5, 5).ToArgb)
+            Assert.AreEqual(Color.Red.ToArgb, lBitmap.GetPixel(65, 15).ToArgb)
 
-            lParams = New UIElementDrawParams(New TextUIElementBase(mRow.Cells("Rank")), lGraphics, lBrush)
+            lParams = New UIElementDrawParams(New TextUIElementBase(mRow.Cells("Rank"), lRect), lGraphics, lBrush)
             Assert.IsTrue(lFilter.DrawElement(DrawPhase.BeforeDrawBackColor, lParams))
-            ' The placeholder rank image is grey; the back brush fills the rest of the area.
-            Assert.AreEqual(Color.FromArgb(128, 128, 128).ToArgb, lBitmap.GetPixel(5, 5).ToArgb)
-            Assert.AreEqual(Color.Blue.ToArgb, lBitmap.GetPixel(150, 40).ToArgb)
+            ' The placeholder rank image is grey and starts at the cell's corner; the back brush
+            ' fills the rest of the cell, and nothing outside it changes.
+            Assert.AreEqual(Color.FromArgb(128, 128, 128).ToArgb, lBitmap.GetPixel(65, 15).ToArgb)
+            Assert.AreEqual(Color.Blue.ToArgb, lBitmap.GetPixel(170, 40).ToArgb)
+            Assert.AreEqual(Color.Red.ToArgb, lBitmap.GetPixel(5, 5).ToArgb)
         End Using
     End Sub
 

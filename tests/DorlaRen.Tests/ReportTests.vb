@@ -51,8 +51,22 @@ Public Class ReportTests
             Dim lLines As List(Of String) = ReportLines(lForm.Viewer1.Document)
             CollectionAssert.Contains(lLines, "Player Profile|Global Score|Alpha (48213)|Charlie (17655)")
             CollectionAssert.Contains(lLines, "Player Profile|Kills/Deaths Ratio|Alpha (8.23)|Charlie (4.47)")
-            CollectionAssert.Contains(lLines, "Combat|Accuracy|Alpha (" & (44.47).ToString("p0") & ")|Charlie (" & (29.54).ToString("p0") & ")")
+            CollectionAssert.Contains(lLines, "Combat|Accuracy|Alpha (" & (0.4447).ToString("p0") & ")|Charlie (" & (0.2954).ToString("p0") & ")")
             Assert.AreEqual(9, lLines.ConvertAll(Function(aLine As String) aLine.Split("|"c)(0)).Distinct.Count)
+        Finally
+            CloseForm(lForm)
+        End Try
+    End Sub
+
+    <Test()> _
+    Public Sub ReportShowsAValueThatAPlayerLacksAsZero()
+        ' Bravo's stats have no suicides and no accuracy, so he is the worst of both.
+        Dim lForm As Form1 = OpenForm("Alpha:True" & vbCrLf & "Bravo:True" & vbCrLf)
+        Try
+            lForm.UltraTabControl1.SelectedTab = lForm.UltraTabControl1.Tabs(2)
+            Dim lLines As List(Of String) = ReportLines(lForm.Viewer1.Document)
+            CollectionAssert.Contains(lLines, "Player Profile|Suicidal tendencies|Alpha needs Lithium (14.00)|Bravo (0)")
+            CollectionAssert.Contains(lLines, "Combat|Accuracy|Alpha (" & (0.4447).ToString("p0") & ")|Bravo (0)")
         Finally
             CloseForm(lForm)
         End Try
@@ -73,8 +87,8 @@ Public Class ReportTests
             Assert.AreEqual(0, lForm.NullProtect(DBNull.Value))
             Assert.AreEqual(12, lForm.NullProtect("12"))
             Assert.AreEqual("1,234.57", lForm.FromFloat(1234.567))
-            StringAssert.StartsWith("26", lForm.ToPercent(0.256))
-            StringAssert.EndsWith("%", lForm.ToPercent(0.256))
+            StringAssert.StartsWith("26", lForm.ToPercent(25.6))
+            StringAssert.EndsWith("%", lForm.ToPercent(25.6))
         End Using
     End Sub
 

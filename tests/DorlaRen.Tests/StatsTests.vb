@@ -52,6 +52,34 @@ Public Class StatsTests
     End Sub
 
     <Test()> _
+    Public Sub AFieldWithoutAValueLeavesTheOtherFieldsInTheirColumns()
+        ' Bravo's stats have an empty rank, accuracy and suicides.
+        Dim lRows As New List(Of Object)
+        Dim lPainted As Exception = Nothing
+        Dim lPaintHandler As Threading.ThreadExceptionEventHandler = Sub(sender As Object, e As Threading.ThreadExceptionEventArgs) lPainted = e.Exception
+        AddHandler mForm.UGPlayerInfo.InitializeRow, Sub(sender As Object, e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) lRows.Add(e.Row.Cells("nick").Value)
+        AddHandler Application.ThreadException, lPaintHandler
+        mForm.CheckedListBox1.Items.Add("Bravo", True)
+        Try
+            Dim lBravo As DataRow = PlayerRows("Bravo")(0)
+            Assert.AreEqual("", lBravo("Rank"))
+            Assert.IsTrue(IsDBNull(lBravo("Overall_small-arms_accuracy")))
+            Assert.AreEqual(133, lBravo("kills"))
+            Assert.IsTrue(IsDBNull(lBravo("suicides")))
+            Assert.AreEqual(11, lBravo("Best_kill_streak"))
+            ' The grid shows his row, with no rank image.
+            mForm.UGPlayerInfo.Refresh()
+            Application.DoEvents()
+            Assert.IsNull(lPainted)
+            CollectionAssert.Contains(lRows, "Bravo")
+        Finally
+            RemoveHandler Application.ThreadException, lPaintHandler
+            mForm.CheckedListBox1.SetItemChecked(ItemIndex(mForm, "Bravo"), False)
+            mForm.CheckedListBox1.Items.Remove("Bravo")
+        End Try
+    End Sub
+
+    <Test()> _
     Public Sub DisablingAPlayerRemovesHisTabRowAndAwards()
         AddCharlie()
         Assert.IsNotNull(FindTab(mForm, "Charlie"))
