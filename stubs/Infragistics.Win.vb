@@ -3,7 +3,7 @@
 ' Infragistics.Win.UltraWinGrid.vb builds these elements and calls the filter when it paints a cell.
 
 Namespace Global.Infragistics.Shared
-    ' Form1.2.vb imports this namespace; nothing from it is used.
+    ' Form1.Imports.vb imports this namespace; nothing from it is used.
     Friend Module SharedPlaceholder
     End Module
 End Namespace
