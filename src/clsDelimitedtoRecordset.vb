@@ -192,9 +192,7 @@ Public Class clsDelimitedtoRecordset
     ''' Each call rewrites schema.ini. Dispose the object afterwards to remove it.
     ''' </summary>
     Public Function Execute(Optional ByVal isFirstRowOnly As Boolean = False) As ADODB.Recordset
-        Dim rs As ADODB.Recordset
-        rs = GetFileRecordSet(isFirstRowOnly)
-        Return rs
+        Return GetFileRecordSet(isFirstRowOnly)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
