@@ -144,7 +144,7 @@ Friend Enum BadgesIndex
     _1222016_3
 End Enum
 
-Friend Enum Ribbonsindex
+Friend Enum RibbonsIndex
 
     _3040109
     _3040718
